@@ -11,9 +11,7 @@ Public Class Form1
         Dim src As String = "C:\test.txt"
         Dim dest As String = "C:\NewTest.txt"
         If File.Exists(src) = True Then
-            ' File.Copy without an overwrite argument throws if dest already exists, so only the
-            ' first click succeeds until NewTest.txt is removed.
-            File.Copy(src, dest)
+            File.Copy(src, dest, True)
             MsgBox("File Copied")
         ElseIf File.Exists(dest) = False Then
             MsgBox("File destination cannot be found")
@@ -25,7 +23,7 @@ Public Class Form1
         Dim src As String = "C:\test.txt"
         Dim dest As String = "C:\NewTest.txt"
         If File.Exists(src) = True Then
-            File.Copy(src, dest)
+            File.Copy(src, dest, True)
             MsgBox("File Copied")
         ElseIf File.Exists(src) = False Then
             MsgBox("File to copy can't be found")
@@ -36,7 +34,7 @@ Public Class Form1
         Dim src As String = "C:\test.txt"
         Dim dest As String = "C:\NewTest.txt"
         If File.Exists(src) = True Then
-            File.Copy(src, dest)
+            File.Copy(src, dest, True)
             MsgBox("File Copied")
         ElseIf File.Exists(src) = False Then
             MsgBox("File to copy can't be found")
@@ -47,7 +45,7 @@ Public Class Form1
         Dim src As String = "C:\test.txt"
         Dim dest As String = "C:\NewTest.txt"
         If File.Exists(src) = True Then
-            File.Copy(src, dest)
+            File.Copy(src, dest, True)
             MsgBox("File Copied")
         ElseIf File.Exists(src) = False Then
             MsgBox("File to copy can't be found")

@@ -49,10 +49,12 @@ Public Class Form1Tests
     <InlineData("btnSummer")>
     <InlineData("btnFall")>
     Public Sub SeasonClickCopiesTestFileAndSaysSo(ByVal buttonName As String)
-        File.WriteAllText("C:\test.txt", "first " & buttonName)
+        For Each content As String In {"first " & buttonName, "second " & buttonName}
+            File.WriteAllText("C:\test.txt", content)
 
-        Assert.True(Click(buttonName))
-        Assert.Equal("first " & buttonName, File.ReadAllText("C:\NewTest.txt"))
+            Assert.True(Click(buttonName))
+            Assert.Equal(content, File.ReadAllText("C:\NewTest.txt"))
+        Next
     End Sub
 
     <Theory>
