@@ -13,8 +13,8 @@ Public Class Form1
         If File.Exists(src) = True Then
             File.Copy(src, dest, True)
             MsgBox("File Copied")
-        ElseIf File.Exists(dest) = False Then
-            MsgBox("File destination cannot be found")
+        ElseIf File.Exists(src) = False Then
+            MsgBox("File to copy can't be found")
         End If
 
     End Sub

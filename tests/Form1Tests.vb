@@ -65,5 +65,9 @@ Public Class Form1Tests
     Public Sub SeasonClickWithoutTestFileWritesNothingAndSaysSo(ByVal buttonName As String)
         Assert.True(Click(buttonName))
         Assert.False(File.Exists("C:\NewTest.txt"))
+
+        File.WriteAllText("C:\NewTest.txt", "earlier copy")
+        Assert.True(Click(buttonName))
+        Assert.Equal("earlier copy", File.ReadAllText("C:\NewTest.txt"))
     End Sub
 End Class
